@@ -1,0 +1,59 @@
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Xml.Serialization
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.3082"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://premconn.premiereconnect.com/2007/02")>  _
+Partial Public Class JobSummaryResult
+    
+    ''' <summary>
+    ''' Filled from the reply's Status element. The class checks nothing itself, so callers read
+    ''' Status before using the summaries.
+    ''' </summary>
+    Private statusField As StatusType
+    
+    Private submitIdField As String
+    
+    ''' <summary>
+    ''' Read from repeated JobSummaryData elements with no wrapper element. The property holds
+    ''' Nothing until set, so check it before looping.
+    ''' </summary>
+    Private jobSummaryDataField() As JobSummaryDataType
+    
+    '''<remarks/>
+    Public Property Status() As StatusType
+        Get
+            Return Me.statusField
+        End Get
+        Set
+            Me.statusField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property SubmitId() As String
+        Get
+            Return Me.submitIdField
+        End Get
+        Set
+            Me.submitIdField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute("JobSummaryData")>  _
+    Public Property JobSummaryData() As JobSummaryDataType()
+        Get
+            Return Me.jobSummaryDataField
+        End Get
+        Set
+            Me.jobSummaryDataField = value
+        End Set
+    End Property
+End Class
