@@ -861,6 +861,59 @@ End Class
  System.SerializableAttribute(),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://premconn.premiereconnect.com/2007/02"),  _
+ System.Xml.Serialization.XmlRootAttribute([Namespace]:="http://premconn.premiereconnect.com/2007/02", IsNullable:=false)>  _
+Public Class Response
+    Inherits System.Web.Services.Protocols.SoapHeader
+    
+    ''' <summary>
+    ''' The reply header sends back the ids of the Request header it answers, so a caller can
+    ''' match a reply to its request.
+    ''' </summary>
+    Private senderKeyField As String
+    
+    Private receiverKeyField As String
+    
+    Private requestIDField As String
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(DataType:="anyURI")>  _
+    Public Property SenderKey() As String
+        Get
+            Return Me.senderKeyField
+        End Get
+        Set
+            Me.senderKeyField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(DataType:="anyURI")>  _
+    Public Property ReceiverKey() As String
+        Get
+            Return Me.receiverKeyField
+        End Get
+        Set
+            Me.receiverKeyField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property RequestID() As String
+        Get
+            Return Me.requestIDField
+        End Get
+        Set
+            Me.requestIDField = value
+        End Set
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.3082"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://premconn.premiereconnect.com/2007/02")>  _
 Public Class Authentication
     

@@ -499,7 +499,7 @@ Public Class TTSObjectPreviewRequest
     ''' Insert is written as repeated Insert elements after the chosen Item element. Nothing and
     ''' an empty array both write none.
     ''' </summary>
-    Private insertField() As InsertType
+    Private insertField() As InsertListInsert
     
     '''<remarks/>
     Public Property SubmitId() As String
@@ -525,7 +525,7 @@ Public Class TTSObjectPreviewRequest
     
     '''<remarks/>
     <System.Xml.Serialization.XmlElementAttribute("Insert")>  _
-    Public Property Insert() As InsertType()
+    Public Property Insert() As InsertListInsert()
         Get
             Return Me.insertField
         End Get

@@ -990,6 +990,142 @@ Public Delegate Sub AddressBlockRetrieveCompletedEventHandler(ByVal sender As Ob
 Public Delegate Sub AddressBlockDeleteCompletedEventHandler(ByVal sender As Object, ByVal e As AddressBlockDeleteCompletedEventArgs)
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub JobCancelCompletedEventHandler(ByVal sender As Object, ByVal e As JobCancelCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub JobDeliveryStatusCompletedEventHandler(ByVal sender As Object, ByVal e As JobDeliveryStatusCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub JobListCompletedEventHandler(ByVal sender As Object, ByVal e As JobListCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub JobPauseCompletedEventHandler(ByVal sender As Object, ByVal e As JobPauseCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub JobResumeCompletedEventHandler(ByVal sender As Object, ByVal e As JobResumeCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub JobReviewActionCompletedEventHandler(ByVal sender As Object, ByVal e As JobReviewActionCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub JobSubmitCompletedEventHandler(ByVal sender As Object, ByVal e As JobSubmitCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub JobSummaryCompletedEventHandler(ByVal sender As Object, ByVal e As JobSummaryCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ListCreateCompletedEventHandler(ByVal sender As Object, ByVal e As ListCreateCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ListDeleteCompletedEventHandler(ByVal sender As Object, ByVal e As ListDeleteCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ListListsCompletedEventHandler(ByVal sender As Object, ByVal e As ListListsCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ListRenameCompletedEventHandler(ByVal sender As Object, ByVal e As ListRenameCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ListRetrieveCompletedEventHandler(ByVal sender As Object, ByVal e As ListRetrieveCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ListRetrieveTableCompletedEventHandler(ByVal sender As Object, ByVal e As ListRetrieveTableCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ListRetrieveTypedCompletedEventHandler(ByVal sender As Object, ByVal e As ListRetrieveTypedCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub MMCoverSheetCreateCompletedEventHandler(ByVal sender As Object, ByVal e As MMCoverSheetCreateCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub MMCoverSheetPreviewCompletedEventHandler(ByVal sender As Object, ByVal e As MMCoverSheetPreviewCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub MMCoverSheetRetrieveCompletedEventHandler(ByVal sender As Object, ByVal e As MMCoverSheetRetrieveCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ReadProfileCompletedEventHandler(ByVal sender As Object, ByVal e As ReadProfileCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ReportCompletedEventHandler(ByVal sender As Object, ByVal e As ReportCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub RescheduleCompletedEventHandler(ByVal sender As Object, ByVal e As RescheduleCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ResendCompletedEventHandler(ByVal sender As Object, ByVal e As ResendCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ServiceStatusCompletedEventHandler(ByVal sender As Object, ByVal e As ServiceStatusCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub StoredObjectDeleteCompletedEventHandler(ByVal sender As Object, ByVal e As StoredObjectDeleteCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub StoredObjectListCompletedEventHandler(ByVal sender As Object, ByVal e As StoredObjectListCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub SubmitToParserCompletedEventHandler(ByVal sender As Object, ByVal e As SubmitToParserCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub TextBlockCreateCompletedEventHandler(ByVal sender As Object, ByVal e As TextBlockCreateCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub TextBlockRetrieveCompletedEventHandler(ByVal sender As Object, ByVal e As TextBlockRetrieveCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub TTSObjectCreateCompletedEventHandler(ByVal sender As Object, ByVal e As TTSObjectCreateCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub TTSObjectPreviewCompletedEventHandler(ByVal sender As Object, ByVal e As TTSObjectPreviewCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub TTSRetrieveCompletedEventHandler(ByVal sender As Object, ByVal e As TTSRetrieveCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub UpdateProfileCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateProfileCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub VoiceScriptCreateCompletedEventHandler(ByVal sender As Object, ByVal e As VoiceScriptCreateCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub VoiceScriptRetrieveCompletedEventHandler(ByVal sender As Object, ByVal e As VoiceScriptRetrieveCompletedEventArgs)
+
+'''<remarks/>
 <System.SerializableAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.3082"),  _
  System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://premconn.premiereconnect.com/2007/02")>  _

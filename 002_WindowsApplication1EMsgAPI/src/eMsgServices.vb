@@ -1064,7 +1064,7 @@ Public Class SubmitToParserRequest
 	
 	Private documentDataField As DocDataType
 	
-	Private parserExtensionsField() As OptionSegmentType
+	Private parserExtensionsField() As SegmentType
 	
 	Public Property SubmitId() As String
 		Get
@@ -1117,7 +1117,7 @@ Public Class SubmitToParserRequest
 	''' than written as nil.
 	''' </summary>
 	<System.Xml.Serialization.XmlArrayItemAttribute("OptionSegment", IsNullable:=false)>  _
-	Public Property ParserExtensions() As OptionSegmentType()
+	Public Property ParserExtensions() As SegmentType()
 		Get
 			Return Me.parserExtensionsField
 		End Get
