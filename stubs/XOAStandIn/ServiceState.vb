@@ -1,0 +1,45 @@
+Option Strict Off
+Option Explicit On
+
+''' <summary>
+''' What the stand-in keeps for the run, and each operation's part. Dispatch is the one place
+''' that routes an operation to its part.
+''' </summary>
+Partial Public Class ServiceState
+
+    Public Function Dispatch(ByVal operation As String, ByVal request As Object, ByVal header As Request) As Object
+        Select Case operation
+            Case "Authenticate" : Return Authenticate(header)
+            Case Else
+                Throw New StandInFault("The stand-in does not serve " & operation & ".")
+        End Select
+    End Function
+
+    Public Shared Function Success() As StatusType
+        Return NewStatus("0", "OK")
+    End Function
+
+    Public Shared Function Failure(ByVal message As String) As StatusType
+        Return NewStatus("1", message)
+    End Function
+
+    Private Shared Function NewStatus(ByVal code As String, ByVal message As String) As StatusType
+        Dim status As New StatusType()
+        status.StatusCode = code
+        status.StatusMessage = message
+        status.SubmissionTime = Date.Now
+        status.CompletionTime = Date.Now
+        Return status
+    End Function
+
+    ''' <summary>
+    ''' A sign-in stand-in, not a user store: any RequesterID and Password that are both given
+    ''' pass.
+    ''' </summary>
+    Private Function Authenticate(ByVal header As Request) As AuthenticateResult
+        Dim result As New AuthenticateResult()
+        Dim missing As String = StandInServer.MissingCredentials(header)
+        If missing IsNot Nothing Then result.Status = Failure("Not authenticated: " & missing)
+        Return result
+    End Function
+End Class
