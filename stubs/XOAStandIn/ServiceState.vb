@@ -8,11 +8,26 @@ Option Explicit On
 Partial Public Class ServiceState
 
     Public Function Dispatch(ByVal operation As String, ByVal request As Object, ByVal header As Request) As Object
-        Select Case operation
-            Case "Authenticate" : Return Authenticate(header)
-            Case Else
-                Throw New StandInFault("The stand-in does not serve " & operation & ".")
-        End Select
+        SyncLock Me
+            Select Case operation
+                Case "Authenticate" : Return Authenticate(header)
+                Case "JobSubmit" : Return JobSubmit(request)
+                Case "SubmitToParser" : Return SubmitToParser(request)
+                Case "JobList" : Return JobList(request)
+                Case "JobSummary" : Return JobSummary(request)
+                Case "JobDeliveryStatus" : Return JobDeliveryStatus(request)
+                Case "JobCancel" : Return JobCancel(request)
+                Case "JobPause" : Return JobPause(request)
+                Case "JobResume" : Return JobResume(request)
+                Case "JobReviewAction" : Return JobReviewAction(request)
+                Case "Reschedule" : Return Reschedule(request)
+                Case "Resend" : Return Resend(request)
+                Case "Report" : Return Report(request)
+                Case "ServiceStatus" : Return ServiceStatus(request)
+                Case Else
+                    Throw New StandInFault("The stand-in does not serve " & operation & ".")
+            End Select
+        End SyncLock
     End Function
 
     Public Shared Function Success() As StatusType

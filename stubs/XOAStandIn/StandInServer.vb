@@ -129,7 +129,7 @@ Public Class StandInServer
     Private Shared Sub Stamp(ByVal result As Object, ByVal request As Object)
         Dim status = result.GetType().GetProperty("Status")
         If status IsNot Nothing AndAlso status.GetValue(result) Is Nothing Then status.SetValue(result, ServiceState.Success())
-        Dim resultId = result.GetType().GetProperty("SubmitId")
+        Dim resultId = result.GetType().GetProperty("SubmitId", Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase)
         Dim requestId = request.GetType().GetProperty("SubmitId")
         If resultId IsNot Nothing AndAlso requestId IsNot Nothing Then resultId.SetValue(result, requestId.GetValue(request))
     End Sub
