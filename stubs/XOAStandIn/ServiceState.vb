@@ -24,6 +24,16 @@ Partial Public Class ServiceState
                 Case "Resend" : Return Resend(request)
                 Case "Report" : Return Report(request)
                 Case "ServiceStatus" : Return ServiceStatus(request)
+                Case "ListCreate" : Return ListCreate(request)
+                Case "ListLists" : Return ListLists(request)
+                Case "ListRename" : Return ListRename(request)
+                Case "ListRetrieve" : Return ListRetrieve(request)
+                Case "ListRetrieveTyped" : Return ListRetrieveTyped(request)
+                Case "ListRetrieveTable" : Return ListRetrieveTable(request)
+                Case "ListDelete" : Return ListDelete(request)
+                Case "AddressBlockAdd" : Return AddressBlockAdd(request)
+                Case "AddressBlockRetrieve" : Return AddressBlockRetrieve(request)
+                Case "AddressBlockDelete" : Return AddressBlockDelete(request)
                 Case Else
                     Throw New StandInFault("The stand-in does not serve " & operation & ".")
             End Select
