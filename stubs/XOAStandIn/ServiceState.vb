@@ -34,6 +34,14 @@ Partial Public Class ServiceState
                 Case "AddressBlockAdd" : Return AddressBlockAdd(request)
                 Case "AddressBlockRetrieve" : Return AddressBlockRetrieve(request)
                 Case "AddressBlockDelete" : Return AddressBlockDelete(request)
+                Case "CFSCreateDir" : Return CFSCreateDir(request)
+                Case "CFSUpload" : Return CFSUpload(request)
+                Case "CFSList" : Return CFSList(request)
+                Case "CFSDownload" : Return CFSDownload(request)
+                Case "CFSRename" : Return CFSRename(request)
+                Case "CFSDelete" : Return CFSDelete(request)
+                Case "UpdateProfile" : Return UpdateProfile(request)
+                Case "ReadProfile" : Return ReadProfile(request)
                 Case Else
                     Throw New StandInFault("The stand-in does not serve " & operation & ".")
             End Select
