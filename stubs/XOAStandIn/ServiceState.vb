@@ -42,6 +42,18 @@ Partial Public Class ServiceState
                 Case "CFSDelete" : Return CFSDelete(request)
                 Case "UpdateProfile" : Return UpdateProfile(request)
                 Case "ReadProfile" : Return ReadProfile(request)
+                Case "TextBlockCreate" : Return TextBlockCreate(request)
+                Case "TTSObjectCreate" : Return TTSObjectCreate(request)
+                Case "VoiceScriptCreate" : Return VoiceScriptCreate(request)
+                Case "MMCoverSheetCreate" : Return MMCoverSheetCreate(request)
+                Case "TextBlockRetrieve" : Return TextBlockRetrieve(request)
+                Case "TTSRetrieve" : Return TTSRetrieve(request)
+                Case "VoiceScriptRetrieve" : Return VoiceScriptRetrieve(request)
+                Case "MMCoverSheetRetrieve" : Return MMCoverSheetRetrieve(request)
+                Case "StoredObjectList" : Return StoredObjectList(request)
+                Case "StoredObjectDelete" : Return StoredObjectDelete(request)
+                Case "TTSObjectPreview" : Return TTSObjectPreview(request)
+                Case "MMCoverSheetPreview" : Return MMCoverSheetPreview(request)
                 Case Else
                     Throw New StandInFault("The stand-in does not serve " & operation & ".")
             End Select
