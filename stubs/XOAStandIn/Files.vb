@@ -19,6 +19,10 @@ Partial Public Class ServiceState
         Return full
     End Function
 
+    Public Sub DeleteStore()
+        If Directory.Exists(storeRoot) Then Directory.Delete(storeRoot, True)
+    End Sub
+
     Private Shared Function NoPath(ByVal relativePath As String) As StatusType
         Return Failure("The path " & relativePath & " does not exist in the file store.")
     End Function

@@ -39,6 +39,7 @@ Public Class StandInServer
 
     Public Sub Dispose() Implements IDisposable.Dispose
         listener.Close()
+        state.DeleteStore()
     End Sub
 
     Private Sub Listen()
