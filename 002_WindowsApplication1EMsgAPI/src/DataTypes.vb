@@ -244,8 +244,8 @@ End Class
 Public Class TTSObjectContentType
     
     ''' <summary>
-    ''' The text that the service speaks. An Insert of a preview request replaces each [N] in it
-    ''' with that Insert's text, N being its number.
+    ''' The text to be spoken. The Insert elements of a preview request carry numbered values
+    ''' to put into it.
     ''' </summary>
     Private tTSTextField As String
     
