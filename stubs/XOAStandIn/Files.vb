@@ -56,13 +56,13 @@ Partial Public Class ServiceState
     ''' <summary>
     ''' The bytes of a DocDataType: base64 when its format says so, else its text as UTF-8.
     ''' </summary>
-    Public Shared Function Decode(ByVal data As DocDataType) As Byte()
+    Private Shared Function Decode(ByVal data As DocDataType) As Byte()
         If data Is Nothing OrElse data.Value Is Nothing Then Return New Byte() {}
         If data.formatSpecified AndAlso data.format = DocEncodingFormat.base64 Then Return Convert.FromBase64String(data.Value)
         Return Text.Encoding.UTF8.GetBytes(data.Value)
     End Function
 
-    Public Shared Function Base64Data(ByVal content As Byte()) As DocDataType
+    Private Shared Function Base64Data(ByVal content As Byte()) As DocDataType
         Dim data As New DocDataType()
         data.format = DocEncodingFormat.base64
         data.formatSpecified = True

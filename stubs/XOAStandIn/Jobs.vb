@@ -50,11 +50,11 @@ Partial Public Class ServiceState
         Return found
     End Function
 
-    Public Shared Function RecOk() As RecStatusType
+    Private Shared Function RecOk() As RecStatusType
         Return NewRecStatus("0", "OK")
     End Function
 
-    Public Shared Function RecError(ByVal message As String) As RecStatusType
+    Private Shared Function RecError(ByVal message As String) As RecStatusType
         Return NewRecStatus("1", message)
     End Function
 

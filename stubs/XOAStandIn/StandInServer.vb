@@ -11,7 +11,7 @@ Option Explicit On
 Public Class StandInServer
     Implements IDisposable
 
-    Public Const Ns As String = "http://premconn.premiereconnect.com/2007/02"
+    Private Const Ns As String = "http://premconn.premiereconnect.com/2007/02"
 
     Private Const SoapNs As String = "http://schemas.xmlsoap.org/soap/envelope/"
 
