@@ -171,12 +171,16 @@ Partial Public Class ServiceState
     Private Function UpdateProfile(ByVal request As ProfileUpdateRequest) As ProfileUpdateResult
         Dim results As New List(Of ProfileItemUpdateResultType)
         For Each item As ProfileUpdateSpecType In If(request.ProfileUpdateItem, New ProfileUpdateSpecType() {})
-            Dim key As String = EntityKey(item.ProfileLevel, item.ItemElementName = ItemChoiceType3.ProfileEntityName, item.Item)
-            If Not profiles.ContainsKey(key) Then profiles.Add(key, New Dictionary(Of String, String))
-            profiles(key)(item.ProfileItemName) = item.ProfileItemValue
             Dim result As New ProfileItemUpdateResultType()
             result.ProfileItemName = item.ProfileItemName
-            result.RecStatus = RecOk()
+            If item.ProfileItemName Is Nothing Then
+                result.RecStatus = RecError("The item names no ProfileItemName.")
+            Else
+                Dim key As String = EntityKey(item.ProfileLevel, item.ItemElementName = ItemChoiceType3.ProfileEntityName, item.Item)
+                If Not profiles.ContainsKey(key) Then profiles.Add(key, New Dictionary(Of String, String))
+                profiles(key)(item.ProfileItemName) = item.ProfileItemValue
+                result.RecStatus = RecOk()
+            End If
             results.Add(result)
         Next
         Dim reply As New ProfileUpdateResult()

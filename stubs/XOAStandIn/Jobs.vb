@@ -174,6 +174,10 @@ Partial Public Class ServiceState
                 data.EntryTime = job.Entered
                 data.JobState = New String() {job.State}
                 data.DestinationCount = DestinationCount(job)
+                Dim group As New DeliveryGroupType()
+                group.DeliveryGroupId = 1
+                group.DeliveryDetail = If(job.Destinations, New DeliveryItemType() {}).Select(Function(destination) Detail(destination, job.State)).ToArray()
+                data.DeliveryGroup = New DeliveryGroupType() {group}
                 item.JobData = New JobDataType() {data}
             End If
             items.Add(item)
@@ -181,6 +185,17 @@ Partial Public Class ServiceState
         Dim reply As New JobDeliveryStatusResult()
         reply.JobDeliveryStatus = items.ToArray()
         Return reply
+    End Function
+
+    ''' <summary>
+    ''' A destination's delivery detail: its address and type, and the state of its job.
+    ''' </summary>
+    Private Shared Function Detail(ByVal destination As DeliveryItemType, ByVal state As String) As DeliveryDetailType
+        Dim address As DeliveryItemGenericType = Generic(destination)
+        Dim result As New DeliveryDetailType()
+        result.Destination = New DestinationType() With {.type = address.type, .typeSpecified = True, .Value = address.Address}
+        result.State = New StateType() With {.Value = [Enum].Parse(GetType(StateStringType), state)}
+        Return result
     End Function
 
     Private Function JobCancel(ByVal request As JobCancelRequest) As JobCancelResult
@@ -260,7 +275,7 @@ Partial Public Class ServiceState
                 item.JobId = asked.JobId
                 item.RecStatus = NotHeld(asked.JobId)
             Else
-                item.JobId = NewJob(If(asked.MessageId, original.MessageId), original.Destinations, original.Documents, original.Delivery).Id
+                item.JobId = NewJob(If(asked.MessageId, original.MessageId), original.Destinations, original.Documents, ResendDelivery(asked, original.Delivery)).Id
                 item.RecStatus = RecOk()
             End If
             items.Add(item)
@@ -268,6 +283,20 @@ Partial Public Class ServiceState
         Dim reply As New ResendResult()
         reply.ResendStatus = items.ToArray()
         Return reply
+    End Function
+
+    ''' <summary>
+    ''' The original job's delivery timing, with the Schedule and StartTime that the entry sends.
+    ''' </summary>
+    Private Shared Function ResendDelivery(ByVal asked As ResendRequestResend, ByVal original As DeliveryType) As DeliveryType
+        Dim delivery As DeliveryType = If(original, New DeliveryType())
+        Return New DeliveryType() With {
+            .Schedule = If(asked.ScheduleSpecified, asked.Schedule, delivery.Schedule),
+            .ScheduleSpecified = asked.ScheduleSpecified OrElse delivery.ScheduleSpecified,
+            .StartTime = If(asked.StartTimeSpecified, asked.StartTime, delivery.StartTime),
+            .StartTimeSpecified = asked.StartTimeSpecified OrElse delivery.StartTimeSpecified,
+            .StopTime = delivery.StopTime,
+            .StopTimeSpecified = delivery.StopTimeSpecified}
     End Function
 
     Private Function Report(ByVal request As ReportRequest) As ReportResult
@@ -279,7 +308,7 @@ Partial Public Class ServiceState
             If FindJob(jobReport.ReportJobId) Is Nothing Then
                 item.RecStatus = NotHeld(jobReport.ReportJobId)
             Else
-                item.ReportJobId = NewJobId()
+                item.ReportJobId = NewJob(Nothing, Nothing, Nothing, Nothing).Id
                 item.RecStatus = RecOk()
             End If
             items.Add(item)
@@ -292,7 +321,8 @@ Partial Public Class ServiceState
     Private Function ServiceStatus(ByVal request As ServiceStatusRequest) As ServiceStatusResponse
         Dim broker As New ServiceStatusResponseBrokerStatus()
         broker.BrokerName = "XOA stand-in"
-        broker.BrokerState = "running"
+        broker.BrokerState = "1"
+        broker.BrokerStateString = "running"
         broker.QueueList = jobs.Values.GroupBy(Function(job) job.State).Select(
             Function(held)
                 Dim queue As New ServiceStatusResponseBrokerStatusQueueInfo()

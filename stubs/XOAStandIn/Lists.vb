@@ -29,7 +29,9 @@ Partial Public Class ServiceState
         Dim reply As New ListCreateResult()
         reply.ListId = request.ListId
         Dim held As StoredList = FindList(request.ListId)
-        If held IsNot Nothing AndAlso request.CreateOption = CreateOptionType.CreateOnly Then
+        If request.ListId Is Nothing OrElse String.IsNullOrEmpty(request.ListId.Value) Then
+            reply.Status = Failure("The request names no ListId.")
+        ElseIf held IsNot Nothing AndAlso request.CreateOption = CreateOptionType.CreateOnly Then
             reply.Status = Failure("The list " & request.ListId.Value & " exists already.")
         ElseIf held Is Nothing AndAlso request.CreateOption = CreateOptionType.ReplaceOnly Then
             reply.Status = NoList(request.ListId)
@@ -45,8 +47,11 @@ Partial Public Class ServiceState
     End Function
 
     Private Function ListLists(ByVal request As ListListsRequest) As ListListsResult
+        Dim found As IEnumerable(Of StoredList) = lists.Values
+        If request.ListStoreSpecified Then found = found.Where(Function(list) list.Id.liststore = request.ListStore)
+        If request.OwnershipSpecified Then found = found.Where(Function(list) list.Id.ownership = request.Ownership)
         Dim reply As New ListListsResult()
-        reply.ListInfo = lists.Values.Select(
+        reply.ListInfo = found.Select(
             Function(list)
                 Dim info As New ListInfoType()
                 info.ListId = list.Id
@@ -195,7 +200,9 @@ Partial Public Class ServiceState
         Next
         Dim reply As New AddressBlockAddResult()
         reply.BlockStore = request.BlockStore
+        reply.BlockStoreSpecified = True
         reply.BlockLevel = request.BlockLevel
+        reply.BlockLevelSpecified = True
         reply.AddBlockStatus = items.ToArray()
         Return reply
     End Function
@@ -210,13 +217,15 @@ Partial Public Class ServiceState
         Next
         Dim reply As New AddressBlockDeleteResult()
         reply.BlockStore = request.BlockStore
+        reply.BlockStoreSpecified = True
         reply.BlockLevel = request.BlockLevel
         reply.DeleteBlockStatus = items.ToArray()
         Return reply
     End Function
 
     ''' <summary>
-    ''' The blocked addresses that the AddressFilter or AddressTypeGroup sent names, at most
+    ''' The blocked addresses that the AddressFilter or AddressTypeGroup sent names, at the
+    ''' BlockLevels sent, at most
     ''' NumToRetrieve of them, a BlockRetrieveList per block level.
     ''' </summary>
     Private Function AddressBlockRetrieve(ByVal request As AddressBlockRetrieveRequest) As AddressBlockRetrieveResult
@@ -233,11 +242,13 @@ Partial Public Class ServiceState
             Dim types As BlockAddressType() = If(group.AddressTypeFilter, New BlockAddressType() {})
             found = found.Where(Function(block) TypeOf block.Item Is BlockDestinationType AndAlso types.Contains(block.Item.type))
         End If
+        If request.BlockLevel IsNot Nothing AndAlso request.BlockLevel.Length > 0 Then found = found.Where(Function(block) request.BlockLevel.Contains(block.Level))
         Dim matching As Block() = found.ToArray()
         Dim limit As Integer = matching.Length
         If Not String.IsNullOrEmpty(request.NumToRetrieve) Then limit = Math.Min(limit, Integer.Parse(request.NumToRetrieve))
         Dim reply As New AddressBlockRetrieveResult()
         reply.BlockStore = request.BlockStore
+        reply.BlockStoreSpecified = True
         reply.NumToRetrieve = request.NumToRetrieve
         reply.TotalCount = matching.Length.ToString()
         reply.BlockRetrieveList = matching.Take(limit).GroupBy(Function(block) block.Level).Select(

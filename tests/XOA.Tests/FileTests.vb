@@ -59,6 +59,8 @@ Public Class FileTests
             New ProfileUpdateSpecType() With {.ProfileLevel = ProfileLevelType.user, .Item = "42", .ItemElementName = ItemChoiceType3.ProfileEntityId, .ProfileItemName = "Retries", .ProfileItemValue = "3"}}
         Dim updated As ProfileUpdateResult = client.UpdateProfile(update)
         Assert.Equal(New String() {"Language", "Retries"}, updated.ProfileItemUpdateResult.Select(Function(result) result.ProfileItemName))
+        update.ProfileUpdateItem(0).ProfileItemName = Nothing
+        Assert.Contains("ProfileItemName", client.UpdateProfile(update).ProfileItemUpdateResult(0).RecStatus.StatusMessage)
 
         Dim read As New ProfileReadRequest()
         read.ProfileLevel = ProfileLevelType.user

@@ -63,6 +63,8 @@ Public Class JobTests
         Dim statuses As JobDeliveryStatusType() = client.JobDeliveryStatus(delivery).JobDeliveryStatus
         Assert.Equal(New String() {"2", "1"}, statuses.Select(Function(status) status.JobData(0).DestinationCount))
         Assert.Equal("Submitted", statuses(0).JobData(0).JobState(0))
+        Dim details As DeliveryDetailType() = statuses(0).JobData(0).DeliveryGroup(0).DeliveryDetail
+        Assert.Equal(New String() {"fax 5550101 Submitted", "fax 5550102 Submitted"}, details.Select(Function(detail) detail.Destination.type.ToString() & " " & detail.Destination.Value & " " & detail.State.Value.ToString()))
     End Sub
 
     <Fact>
@@ -96,10 +98,13 @@ Public Class JobTests
         Assert.Equal(New Date(2031, 5, 6, 0, 0, 0, DateTimeKind.Utc), Listed(id)(0).ScheduledTime.ToUniversalTime())
 
         Dim resend As New ResendRequest()
-        resend.Resend = {New ResendRequestResend() With {.JobId = id}}
-        Dim copy As JobIdType = client.Resend(resend).ResendStatus(0).JobId
-        Assert.NotEqual(id.MRN, copy.MRN)
-        Assert.Equal("1", Listed(copy)(0).DestinationCount)
+        resend.Resend = {New ResendRequestResend() With {.JobId = id}, New ResendRequestResend() With {.JobId = id, .StartTime = New Date(2033, 3, 3, 3, 3, 3, DateTimeKind.Utc), .StartTimeSpecified = True}}
+        Dim copies As JobIdType() = client.Resend(resend).ResendStatus.Select(Function(status) status.JobId).ToArray()
+        Assert.NotEqual(id.MRN, copies(0).MRN)
+        Dim resent As JobListItemType() = Listed(copies)
+        Assert.Equal("1", resent(0).DestinationCount)
+        Assert.Equal(New Date(2031, 5, 6, 0, 0, 0, DateTimeKind.Utc), resent(0).ScheduledTime.ToUniversalTime())
+        Assert.Equal(New Date(2033, 3, 3, 3, 3, 3, DateTimeKind.Utc), resent(1).ScheduledTime.ToUniversalTime())
 
         Dim report As New ReportRequest()
         report.Item = New ReportRequestJobReports() With {.Report = {New JobReportType() With {.ReportJobId = id}}}
@@ -107,6 +112,7 @@ Public Class JobTests
         Assert.Equal(id.MRN, reported.JobId.MRN)
         Assert.NotNull(reported.ReportJobId.MRN)
         Assert.NotEqual(id.MRN, reported.ReportJobId.MRN)
+        Assert.Equal("0", Listed(reported.ReportJobId)(0).RecStatus.StatusCode)
     End Sub
 
     <Fact>
@@ -126,7 +132,7 @@ Public Class JobTests
         request.Notes = "hello"
         Dim status As ServiceStatusResponse = client.ServiceStatus(request)
         Assert.Equal("hello", status.Notes)
-        Assert.Equal("running", status.BrokerStatus.BrokerState)
+        Assert.Equal("running", status.BrokerStatus.BrokerStateString)
         Dim all As JobListItemType() = Listed()
         Dim submitted = status.BrokerStatus.QueueList.Single(Function(queue) queue.Name = "Submitted")
         Assert.Equal(all.Count(Function(item) item.JobState(0) = "Submitted").ToString(), submitted.MessageCount)

@@ -68,6 +68,20 @@ Public Class ListTests
         Assert.NotEqual("0", client.ListRename(rename).Status.StatusCode)
         Assert.NotEqual("0", client.ListDelete(New ListDeleteRequest() With {.ListId = ListId("missing")}).Status.StatusCode)
         Assert.NotEqual("0", client.ListRetrieve(New ListRetrieveRequest() With {.ListId = ListId("missing")}).Status.StatusCode)
+        Dim unnamed As ListCreateResult = Create(Nothing, CreateOptionType.CreateOrReplace)
+        Assert.Contains("ListId", unnamed.Status.StatusMessage)
+    End Sub
+
+    <Fact>
+    Public Sub ListListsSelectsByStoreAndOwnership()
+        Dim request As New ListCreateRequest()
+        request.ListId = New ListIdType() With {.Value = "team", .liststore = ListStoreType.MR, .ownership = OwnershipLevelType.group, .ownershipSpecified = True}
+        client.ListCreate(request)
+        Create("mine", CreateOptionType.CreateOrReplace)
+        Dim names = Function(asked As ListListsRequest) client.ListLists(asked).ListInfo.Select(Function(info) info.ListId.Value).ToArray()
+        Assert.Equal(New String() {"team"}, names(New ListListsRequest() With {.ListStore = ListStoreType.MR, .ListStoreSpecified = True}))
+        Assert.Equal(New String() {"team"}, names(New ListListsRequest() With {.Ownership = OwnershipLevelType.group, .OwnershipSpecified = True}))
+        Assert.Contains("mine", names(New ListListsRequest() With {.ListStore = ListStoreType.XDDS, .ListStoreSpecified = True}))
     End Sub
 
     Private Shared Function FaxBlock(ByVal phone As String) As BlockDestinationType
@@ -109,6 +123,24 @@ Public Class ListTests
         Assert.All(Unblock(FaxBlock("5550111"), "spam.example"), Sub(status) Assert.Equal("0", status.RecStatus.StatusCode))
         request.NumToRetrieve = Nothing
         Assert.Equal("0", client.AddressBlockRetrieve(request).TotalCount)
+    End Sub
+
+    <Fact>
+    Public Sub BlocksAreRetrievedByTheirLevel()
+        Dim add As New AddressBlockAddRequest()
+        add.BlockLevel = BlockLevelType.customer
+        add.Address = {New AddressBlockAddRequestAddress() With {.Item = FaxBlock("5550133")}}
+        Assert.Equal(BlockLevelType.customer, client.AddressBlockAdd(add).BlockLevel)
+        add.BlockLevel = BlockLevelType.user
+        add.Address = {New AddressBlockAddRequestAddress() With {.Item = FaxBlock("5550134")}}
+        client.AddressBlockAdd(add)
+        Dim request As New AddressBlockRetrieveRequest()
+        request.BlockLevel = {BlockLevelType.customer}
+        request.Item = New AddressFilterType() With {.BlockAddress = {FaxBlock("5550133"), FaxBlock("5550134")}}
+        Dim found As BlockRetrieveListType = client.AddressBlockRetrieve(request).BlockRetrieveList.Single()
+        Assert.Equal(BlockLevelType.customer, found.blockLevel)
+        Assert.Equal("5550133", CType(found.BlockRetrieveInfo.Single().Item, BlockDestinationType).Value)
+        Unblock(FaxBlock("5550133"), FaxBlock("5550134"))
     End Sub
 
     <Fact>
