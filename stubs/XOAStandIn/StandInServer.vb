@@ -96,9 +96,8 @@ Public Class StandInServer
         Catch ex As InvalidOperationException
             Throw New StandInFault("The stand-in can't read the " & operation.Name & " message: " & If(ex.InnerException, ex).Message)
         End Try
-        If operation.Name <> "Authenticate" AndAlso MissingCredentials(header) IsNot Nothing Then
-            Throw New StandInFault(operation.Name & " was sent without credentials: " & MissingCredentials(header))
-        End If
+        Dim missing As String = If(operation.Name = "Authenticate", Nothing, MissingCredentials(header))
+        If missing IsNot Nothing Then Throw New StandInFault(operation.Name & " was sent without credentials: " & missing)
         Dim result As Object = state.Dispatch(operation.Name, request, header)
         Stamp(result, request)
         Dim reply As New Response()
